@@ -473,7 +473,7 @@ Public Class IxvaVan
 
                 ' The first breakup row fills the row already laid out in the report. Every later
                 ' row is built as a new table row and appended. The new cells are in the order
-                ' Description, base value, SGST or UTGST, CGST, IGST, Cess, tax amount, and must
+                ' Description, base value, CGST, SGST or UTGST, IGST, Cess, tax amount, and must
                 ' stay in line with the designed row's columns.
                 If (ndx + 1) = 1 Then
                     If dr("Description") <> "" Then
@@ -549,7 +549,7 @@ Public Class IxvaVan
                     cellTemp.Width = 83
                     cellTemp.Font = mFont
                     cellTemp.BorderColor = System.Drawing.Color.Black
-                    cellTemp.Text = Format(Val(dr(gstTaxType)), FormatPrecision)
+                    cellTemp.Text = Format(Val(dr("CGST")), FormatPrecision)
                     cellTemp.Borders = DevExpress.XtraPrinting.BorderSide.Right + DevExpress.XtraPrinting.BorderSide.Bottom
                     cellTemp.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     rowTemp.Cells.Add(cellTemp)
@@ -558,7 +558,7 @@ Public Class IxvaVan
                     cellTemp.Width = 83
                     cellTemp.Font = mFont
                     cellTemp.BorderColor = System.Drawing.Color.Black
-                    cellTemp.Text = Format(Val(dr("CGST")), FormatPrecision)
+                    cellTemp.Text = Format(Val(dr(gstTaxType)), FormatPrecision)
                     cellTemp.Borders = DevExpress.XtraPrinting.BorderSide.Right + DevExpress.XtraPrinting.BorderSide.Bottom
                     cellTemp.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                     rowTemp.Cells.Add(cellTemp)
