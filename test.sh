@@ -8,6 +8,6 @@ dotnet build src/Fennoren.vbproj -nologo -v q
 rm -rf "$APP" && mkdir -p "$APP" && cp -r src/bin "$APP"
 sed 's/Database=fennoren;/Database=fennoren_test;/' src/Web.config > "$APP/Web.config"
 pg_ctlcluster 15 main start > /dev/null 2>&1 || true
-runuser -u postgres -- dropdb --if-exists fennoren_test
+runuser -u postgres -- dropdb --if-exists --force fennoren_test
 APP=$APP DB=fennoren_test PORT=8090 ./start.sh
 dotnet test tests/Fennoren.Tests.vbproj -nologo
