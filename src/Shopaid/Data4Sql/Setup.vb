@@ -11,9 +11,7 @@ Namespace Shopaid.Data4Sql
         Public Shared Function GetClientName(ByVal Con As DbConnection) As String
             Dim Cmd As DbCommand = Con.CreateCommand
             Cmd.CommandText = "SELECT ClientName FROM Setup"
-            Dim ClientName As Object = Cmd.ExecuteScalar
-            If ClientName Is Nothing OrElse IsDBNull(ClientName) Then Return ""
-            Return ClientName
+            Return If(Cmd.ExecuteScalar, "")
         End Function
     End Class
 End Namespace

@@ -37,7 +37,7 @@ Namespace Web.Util4BillPrint
             Cmd.CommandType = CommandType.StoredProcedure
             Try
                 Dim Xml As Object = Cmd.ExecuteScalar
-                If Xml Is Nothing OrElse IsDBNull(Xml) Then Return "No data found"
+                If IsDBNull(Xml) Then Return "No data found"
                 Return Xml
             Catch ex As DbException
                 Return ex.Message
