@@ -5,7 +5,8 @@ Imports Xunit
 
 ''' <summary>
 ''' The bill page as test.sh serves it: its own database, fennoren_test, and its own app root.
-''' Store 1 (precision 2) has a pincode; store 2 (precision 3) has none.
+''' Store 1 (precision 2) has a pincode and two bill header messages; store 2 (precision 3) has
+''' neither.
 ''' </summary>
 Public Class BillPrintTests
     Implements IClassFixture(Of BillPrintTests.StoreData)
@@ -23,7 +24,7 @@ Public Class BillPrintTests
             Sql("INSERT INTO OptionGroup (OptionGroupId, OptionGroupDescription) VALUES (1, @p0)", "Bill")
             For Each StoreCode In {1, 2}
                 For Each Key In {"BillHeaderMessage1", "BillHeaderMessage2", "BillHeaderMessage3"}
-                    Sql("INSERT INTO OptionParameter VALUES (1, @p0, @p1, @p2)", StoreCode, Key, "")
+                    Sql("INSERT INTO OptionParameter VALUES (1, @p0, @p1, @p2)", StoreCode, Key, If(StoreCode = 1 AndAlso Key <> "BillHeaderMessage2", Key & " of store one", ""))
                 Next
             Next
         End Sub
@@ -70,7 +71,7 @@ Public Class BillPrintTests
         Dim Html As String = GetBill(1, 101, "Bill")
 
         Assert.Contains("<div>A &amp; B Pharma</div>", Html)
-        Assert.Contains("<img src=""/shopaid/logo/ABPharma/quavivo.jpg"">", Html)
+        Assert.Contains("<img src=""/shopaid/logo/ABPharma/quavivo.jpg""></td><td>BillHeaderMessage1 of store one<br>BillHeaderMessage3 of store one<br></td>", Html)
         Assert.Contains("<td>12 Main Road, Near Bus Stand, Chennai - 600001.</td>", Html)
         Assert.Contains("<td>9840000001</td><td>LandLine Number</td><td>044-2400001</td><td>Email ID</td><td>store1@example.com</td>", Html)
         Assert.Contains("<td>DL-1234</td><td>CIN </td><td>U24230TN2020PTC000001</td><td>GSTIN</td><td>33AAACA0001A1Z5</td>", Html)

@@ -153,7 +153,7 @@ Public Class IxvaVan
         Dim xOptionValue As XmlNode
         Dim objOptions As Shopaid.Data4Sql.OptionGroup
 
-        Dim i4 As UInt16
+        Dim i4 As String = "0"
 
         Try
             ParamTable = New Hashtable
@@ -622,6 +622,7 @@ Public Class IxvaVan
                     tmpAddress.Append(xOptionValue.Attributes("ParameterValue").Value & vbCrLf)
                 End If
             Next
+            BillReport.XrTableCell7.Text = tmpAddress.ToString
 
             Return BillReport
 
