@@ -119,17 +119,12 @@ Public Class IxvaVan
     ''' Returns the filled report, not a file. The connection is closed on both success and failure.
     ''' </summary>
     Public Function CreatePrint() As Object Implements IBillPrint.CreatePrint
-        Dim DA As DbDataAdapter = Nothing
         Dim xBillInfoNode As XmlNode
         Dim xBillHeaderDoc As XmlDocument
 
         Dim BillReport As New RWBill4Quavivo
         Dim tmpAddress As StringBuilder = New StringBuilder
-        Dim pakcaseAddress As StringBuilder = New StringBuilder
-        Dim xAmount As Double = 0.0
-        Dim xTotTaxAmt As Double = 0.0
         Dim stream As System.IO.StringReader
-        Dim x As DateTime
 
         Dim FontName As String
         Dim FontSize As Integer
@@ -139,13 +134,11 @@ Public Class IxvaVan
         Dim i As Integer
         Dim dtTaxBreakup As DataTable
         Dim ndx As Integer
-        Dim Precision4Trans As String
         Dim Precision4Reports As String
         Dim TaxType As Integer
         Dim FormatPrecision As String
         Dim TransId As Integer
         Dim columnTaxAmount As DataColumn
-        Dim TotalTaxAmount As Integer
         Dim dr As DataRow
         Dim TaxBreakup As String()
         Dim ErrorMessage As String
@@ -169,8 +162,6 @@ Public Class IxvaVan
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
-
-            Dim BillNumber As String = TransactionSeries & Print_TransactionNumber
 
             Dim BillHeader As String
             BillHeader = Fennoren.Web.Util4BillPrint.BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, 2)
@@ -285,11 +276,10 @@ Public Class IxvaVan
                 BillReport.cellDoctorName.Text() = xBillInfoNode.Attributes("DoctorName").Value
             End If
             If xBillInfoNode.Attributes("CustomerName") IsNot Nothing AndAlso xBillInfoNode.Attributes("CustomerName").Value <> "" Then
-                Dim cellPatientText = ""
-                cellPatientText = xBillInfoNode.Attributes("CustomerName").Value
+                Dim cellPatientText = xBillInfoNode.Attributes("CustomerName").Value
                 If xBillInfoNode.Attributes("GSTNumber") IsNot Nothing AndAlso xBillInfoNode.Attributes("GSTNumber").Value <> "" Then
                     ' A customer with a GSTIN prints as "<name> , GSTIN : <number>".
-                    cellPatientText = cellPatientText & " , " & "GSTIN" & " " & ":" & " " & xBillInfoNode.Attributes("GSTNumber").Value
+                    cellPatientText = cellPatientText & " , GSTIN : " & xBillInfoNode.Attributes("GSTNumber").Value
                 End If
 
                 BillReport.cellPatientName.Text() = cellPatientText
@@ -324,8 +314,6 @@ Public Class IxvaVan
 
             tmpAddress = New StringBuilder
 
-            x = Now
-
             i4 = "9"
 
             ' The comparison is case sensitive: only exactly "Bill" prints as "BILL", and anything
@@ -343,7 +331,7 @@ Public Class IxvaVan
                 If xBillInfoNode.Attributes("PODState") IsNot Nothing AndAlso xBillInfoNode.Attributes("PODState").Value <> "" Then
                     ' The place of supply prints as "StateName & Code" only when both the name and
                     ' the code are present.
-                    BillReport.cellPOS.Text() = xBillInfoNode.Attributes("PODStateName").Value & " " & "&" & " " & xBillInfoNode.Attributes("PODState").Value
+                    BillReport.cellPOS.Text() = xBillInfoNode.Attributes("PODStateName").Value & " & " & xBillInfoNode.Attributes("PODState").Value
                 End If
             End If
 
@@ -363,7 +351,6 @@ Public Class IxvaVan
             columnTaxAmount = New DataColumn("TotAmount", System.Type.GetType("System.Double"))
             dsProducts.Tables("Product").Columns.Add(columnTaxAmount)
 
-            TotalTaxAmount = dsProducts.Tables("Product").Rows.Count
             For Each rowSno In dsProducts.Tables("Product").Rows
                 rowSno("Quantity") = CDbl(rowSno("Quantity"))
                 rowSno("TotAmount") = CDbl(rowSno("BillAmount")) / CDbl(rowSno("SaleUnit"))
@@ -373,7 +360,6 @@ Public Class IxvaVan
 
             i4 = "10"
 
-            Precision4Trans = Helper.GetPrecision4Trans
             Precision4Reports = Helper.GetPrecision4Reports
 
             BillReport.DataSource = dsProducts
@@ -475,7 +461,7 @@ Public Class IxvaVan
                 ' row is built as a new table row and appended. The new cells are in the order
                 ' Description, base value, CGST, SGST or UTGST, IGST, Cess, tax amount, and must
                 ' stay in line with the designed row's columns.
-                If (ndx + 1) = 1 Then
+                If ndx = 0 Then
                     If dr("Description") <> "" Then
                         BillReport.cellDesc.Text = dr("Description")
                     Else
@@ -615,7 +601,7 @@ Public Class IxvaVan
                 ElseIf i = 2 Then
                     xLType = "BillHeaderMessage3"
                 End If
-                xOptionValue = xOptionsXML.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & xLType.ToString & "']")
+                xOptionValue = xOptionsXML.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & xLType & "']")
                 If xOptionValue.Attributes("ParameterValue").Value <> "" Then
                     ' Non-empty messages are joined one per line with CRLF. Empty ones add no
                     ' blank line.
