@@ -130,7 +130,7 @@ Public Class IxvaVan
         Dim FontSize As Integer
         Dim mFont As Font
 
-        Dim rowSno As DataRow
+        Dim rowProduct As DataRow
         Dim i As Integer
         Dim dtTaxBreakup As DataTable
         Dim ndx As Integer
@@ -138,7 +138,7 @@ Public Class IxvaVan
         Dim TaxType As Integer
         Dim FormatPrecision As String
         Dim TransId As Integer
-        Dim columnTaxAmount As DataColumn
+        Dim columnTotAmount As DataColumn
         Dim dr As DataRow
         Dim TaxBreakup As String()
         Dim ErrorMessage As String
@@ -146,13 +146,13 @@ Public Class IxvaVan
         Dim xOptionValue As XmlNode
         Dim objOptions As Shopaid.Data4Sql.OptionGroup
 
-        Dim i4 As String = "0"
+        Dim Stage As String = "0"
 
         Try
             ParamTable = New Hashtable
-            ' i4 records the stage reached. The Catch block reports it, so a change to the order
+            ' Stage records the step reached. The Catch block reports it, so a change to the order
             ' of steps should move the markers with them.
-            i4 = "1"
+            Stage = "1"
 
             Con = Web.Help.Helper.GetConnection
             ' The connection is opened only if it is not already open, but the Finally block
@@ -171,7 +171,7 @@ Public Class IxvaVan
             Dim BillDetail As String
             BillDetail = Fennoren.Web.Util4BillPrint.BillPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, 2)
 
-            i4 = "2"
+            Stage = "2"
             ' The helper returns either bill XML or an error text. The presence of the root tag
             ' decides which, and the thrown message names the stored procedure that produced the
             ' text.
@@ -182,7 +182,7 @@ Public Class IxvaVan
                 Throw New ApplicationException(BillHeader & " - " & "ssp_BillCopyHeader4Print")
             End If
 
-            i4 = "3"
+            Stage = "3"
             If BillDetail.Contains("<BillInfo>") = True Then
                 xBillDetailDoc = New XmlDocument
                 xBillDetailDoc.LoadXml(BillDetail)
@@ -193,23 +193,23 @@ Public Class IxvaVan
             ' getting the Store Details and Msgs By passing the StoreCode
 
             Dim StoreDetails As String
-            Dim xStoreDetailsNode As XmlDocument = Nothing
+            Dim xStoreDetailsDoc As XmlDocument = Nothing
 
 
-            i4 = "4"
+            Stage = "4"
             If StoreCode <> 0 Then
                 StoreDetails = Fennoren.Web.Util4BillPrint.BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
                 If StoreDetails.Contains("<StoreDetails>") = True Then
-                    xStoreDetailsNode = New XmlDocument
-                    xStoreDetailsNode.LoadXml(StoreDetails)
+                    xStoreDetailsDoc = New XmlDocument
+                    xStoreDetailsDoc.LoadXml(StoreDetails)
                 Else
                     Throw New ApplicationException(StoreDetails & " - " & "ssp_GetStoreDetails4PrintOut")
                 End If
             End If
-            i4 = "5"
+            Stage = "5"
             ' "//" searches from the document root, so the store node is found wherever it sits
             ' under StoreDetails.
-            Dim xTransDetailNode As XmlNode = xStoreDetailsNode.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            Dim xStoreNode As XmlNode = xStoreDetailsDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             xBillInfoNode = xBillHeaderDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
             ' Spaces and "&" are stripped from the client name to form the logo folder, so "A & B
@@ -222,52 +222,52 @@ Public Class IxvaVan
             End If
 
 
-            If xTransDetailNode.Attributes("Address1") IsNot Nothing AndAlso xTransDetailNode.Attributes("Address1").Value <> "" Then
-                tmpAddress.Append(xTransDetailNode.Attributes("Address1").Value)
+            If xStoreNode.Attributes("Address1") IsNot Nothing AndAlso xStoreNode.Attributes("Address1").Value <> "" Then
+                tmpAddress.Append(xStoreNode.Attributes("Address1").Value)
             End If
-            If xTransDetailNode.Attributes("Address2") IsNot Nothing AndAlso xTransDetailNode.Attributes("Address2").Value <> "" Then
-                tmpAddress.Append(", " & xTransDetailNode.Attributes("Address2").Value)
+            If xStoreNode.Attributes("Address2") IsNot Nothing AndAlso xStoreNode.Attributes("Address2").Value <> "" Then
+                tmpAddress.Append(", " & xStoreNode.Attributes("Address2").Value)
             End If
-            If xTransDetailNode.Attributes("Address3") IsNot Nothing AndAlso xTransDetailNode.Attributes("Address3").Value <> "" Then
-                tmpAddress.Append(", " & xTransDetailNode.Attributes("Address3").Value)
+            If xStoreNode.Attributes("Address3") IsNot Nothing AndAlso xStoreNode.Attributes("Address3").Value <> "" Then
+                tmpAddress.Append(", " & xStoreNode.Attributes("Address3").Value)
             End If
 
             ' CityName and Pincode must exist as attributes, because only their emptiness is
             ' checked. With both present the tail reads ", City - Pincode."; with no pincode it
             ' reads ", City.".
-            If (xTransDetailNode.Attributes("CityName").Value <> "") And (xTransDetailNode.Attributes("Pincode").Value <> "") Then
-                tmpAddress.Append(", " & xTransDetailNode.Attributes("CityName").Value & " - " & xTransDetailNode.Attributes("Pincode").Value & ".")
+            If (xStoreNode.Attributes("CityName").Value <> "") And (xStoreNode.Attributes("Pincode").Value <> "") Then
+                tmpAddress.Append(", " & xStoreNode.Attributes("CityName").Value & " - " & xStoreNode.Attributes("Pincode").Value & ".")
             Else
-                tmpAddress.Append(", " & xTransDetailNode.Attributes("CityName").Value & ".")
+                tmpAddress.Append(", " & xStoreNode.Attributes("CityName").Value & ".")
             End If
 
-            If xTransDetailNode.Attributes("Mobile") IsNot Nothing AndAlso xTransDetailNode.Attributes("Mobile").Value <> "" Then
-                BillReport.cellPhone.Text() = xTransDetailNode.Attributes("Mobile").Value
+            If xStoreNode.Attributes("Mobile") IsNot Nothing AndAlso xStoreNode.Attributes("Mobile").Value <> "" Then
+                BillReport.cellPhone.Text() = xStoreNode.Attributes("Mobile").Value
             End If
-            If xTransDetailNode.Attributes("LandLine") IsNot Nothing AndAlso xTransDetailNode.Attributes("LandLine").Value <> "" Then
-                BillReport.cellLandline.Text() = xTransDetailNode.Attributes("LandLine").Value
+            If xStoreNode.Attributes("LandLine") IsNot Nothing AndAlso xStoreNode.Attributes("LandLine").Value <> "" Then
+                BillReport.cellLandline.Text() = xStoreNode.Attributes("LandLine").Value
             End If
-            If xTransDetailNode.Attributes("Email") IsNot Nothing AndAlso xTransDetailNode.Attributes("Email").Value <> "" Then
-                BillReport.cellEmail.Text() = xTransDetailNode.Attributes("Email").Value
+            If xStoreNode.Attributes("Email") IsNot Nothing AndAlso xStoreNode.Attributes("Email").Value <> "" Then
+                BillReport.cellEmail.Text() = xStoreNode.Attributes("Email").Value
             End If
-            If xTransDetailNode.Attributes("DLNumber") IsNot Nothing AndAlso xTransDetailNode.Attributes("DLNumber").Value <> "" Then
-                BillReport.cellDLNo.Text() = xTransDetailNode.Attributes("DLNumber").Value
+            If xStoreNode.Attributes("DLNumber") IsNot Nothing AndAlso xStoreNode.Attributes("DLNumber").Value <> "" Then
+                BillReport.cellDLNo.Text() = xStoreNode.Attributes("DLNumber").Value
             End If
             ' The store GSTIN comes from the bill header, not from the store details record.
             If xBillInfoNode.Attributes("StoreGSTIN") IsNot Nothing AndAlso xBillInfoNode.Attributes("StoreGSTIN").Value <> "" Then
                 BillReport.cellTIN.Text() = xBillInfoNode.Attributes("StoreGSTIN").Value
             End If
-            If xTransDetailNode.Attributes("CIN") IsNot Nothing AndAlso xTransDetailNode.Attributes("CIN").Value <> "" Then
-                BillReport.cellCIN.Text() = xTransDetailNode.Attributes("CIN").Value
+            If xStoreNode.Attributes("CIN") IsNot Nothing AndAlso xStoreNode.Attributes("CIN").Value <> "" Then
+                BillReport.cellCIN.Text() = xStoreNode.Attributes("CIN").Value
             End If
 
-            i4 = "6"
+            Stage = "6"
 
             BillReport.cellStoreAddress.Text() = tmpAddress.ToString
 
             tmpAddress = New StringBuilder
 
-            i4 = "7"
+            Stage = "7"
             If xBillInfoNode.Attributes("BillNumber") IsNot Nothing AndAlso xBillInfoNode.Attributes("BillNumber").Value <> "" Then
                 BillReport.cellBillNum.Text() = xBillInfoNode.Attributes("BillNumber").Value
             End If
@@ -290,7 +290,7 @@ Public Class IxvaVan
                 BillReport.cellPatientMobile.Text() = xBillInfoNode.Attributes("CAMobile").Value
             End If
 
-            i4 = "8.1"
+            Stage = "8.1"
 
             If xBillInfoNode.Attributes("Address1") IsNot Nothing AndAlso xBillInfoNode.Attributes("Address1").Value <> "" Then
                 BillReport.cellPatientAddress.Text() = xBillInfoNode.Attributes("Address1").Value & ", "
@@ -310,11 +310,11 @@ Public Class IxvaVan
                 BillReport.cellPatientAddress.Text() = BillReport.cellPatientAddress.Text() & xBillInfoNode.Attributes("CACityName").Value
             End If
 
-            i4 = "8"
+            Stage = "8"
 
             tmpAddress = New StringBuilder
 
-            i4 = "9"
+            Stage = "9"
 
             ' The comparison is case sensitive: only exactly "Bill" prints as "BILL", and anything
             ' else, including "bill" or Nothing, prints as "BILL COPY". The Type property is
@@ -343,22 +343,22 @@ Public Class IxvaVan
             Dim dsProducts As New DataSet("Product")
             dsProducts.ReadXml(stream)
 
-            i4 = "9.5"
+            Stage = "9.5"
 
             ' TotAmount is BillAmount divided by SaleUnit in Double arithmetic, so a bill amount
             ' of 120 over a sale unit of 10 gives 12. A SaleUnit of 0 gives Infinity, or NaN when
             ' both are 0, rather than an exception.
-            columnTaxAmount = New DataColumn("TotAmount", System.Type.GetType("System.Double"))
-            dsProducts.Tables("Product").Columns.Add(columnTaxAmount)
+            columnTotAmount = New DataColumn("TotAmount", System.Type.GetType("System.Double"))
+            dsProducts.Tables("Product").Columns.Add(columnTotAmount)
 
-            For Each rowSno In dsProducts.Tables("Product").Rows
-                rowSno("Quantity") = CDbl(rowSno("Quantity"))
-                rowSno("TotAmount") = CDbl(rowSno("BillAmount")) / CDbl(rowSno("SaleUnit"))
+            For Each rowProduct In dsProducts.Tables("Product").Rows
+                rowProduct("Quantity") = CDbl(rowProduct("Quantity"))
+                rowProduct("TotAmount") = CDbl(rowProduct("BillAmount")) / CDbl(rowProduct("SaleUnit"))
 
             Next
 
 
-            i4 = "10"
+            Stage = "10"
 
             Precision4Reports = Helper.GetPrecision4Reports
 
@@ -584,7 +584,7 @@ Public Class IxvaVan
 
             tmpAddress = New StringBuilder
 
-            Dim xLType As String = ""
+            Dim xMessageKey As String = ""
 
 
             ' Bill options are read per store. Each of the three BillHeaderMessage parameters must
@@ -595,13 +595,13 @@ Public Class IxvaVan
 
             For i = 0 To 2
                 If i = 0 Then
-                    xLType = "BillHeaderMessage1"
+                    xMessageKey = "BillHeaderMessage1"
                 ElseIf i = 1 Then
-                    xLType = "BillHeaderMessage2"
+                    xMessageKey = "BillHeaderMessage2"
                 ElseIf i = 2 Then
-                    xLType = "BillHeaderMessage3"
+                    xMessageKey = "BillHeaderMessage3"
                 End If
-                xOptionValue = xOptionsXML.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & xLType & "']")
+                xOptionValue = xOptionsXML.SelectSingleNode("//BillOptions/Parameter[@ParameterKey = '" & xMessageKey & "']")
                 If xOptionValue.Attributes("ParameterValue").Value <> "" Then
                     ' Non-empty messages are joined one per line with CRLF. Empty ones add no
                     ' blank line.
@@ -617,7 +617,7 @@ Public Class IxvaVan
             ' Every failure is rethrown as an ApplicationException with the last stage marker, as
             ' in "Error At : 7     Error : ...". The original exception type and stack trace are
             ' not carried into the new exception.
-            Throw New ApplicationException("Error At : " & i4 & "     Error : " & ex.Message)
+            Throw New ApplicationException("Error At : " & Stage & "     Error : " & ex.Message)
         Finally
             If Con.State <> ConnectionState.Closed Then Con.Close()
         End Try
